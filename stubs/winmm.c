@@ -31,7 +31,7 @@ int PlaySound(const char *name, int hmod, int flags)
     else if (flags & SND_PURGE)
         report("nothing playing", "");
     looping[0] = '\0';
-    if ((flags & SND_PURGE) || !(flags & SND_FILENAME) || !name)
+    if ((flags & SND_PURGE) || !(flags & SND_FILENAME))
         return 1;
     for (; *name && n < sizeof path - 1; name++) {
         char c = *name == '\\' ? '/' : *name;
